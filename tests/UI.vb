@@ -1,0 +1,33 @@
+Imports System.Windows.Forms
+
+''' <summary>
+''' Drives the program's forms from a test: the timer runs on the test's own thread, so it keeps
+''' ticking inside the modal loop of a dialog that the program opens.
+''' </summary>
+Friend Module UI
+
+    ''' <summary>Runs act once on the first visible form of type T that opens and is ready.</summary>
+    Sub WhenShown(Of T As Form)(ByVal act As Action(Of T), Optional ByVal ready As Func(Of T, Boolean) = Nothing)
+        Dim timer As New Timer With {.Interval = 50}
+        AddHandler timer.Tick, Sub()
+                                   For Each f As Form In Application.OpenForms
+                                       If TypeOf f Is T AndAlso f.Visible AndAlso (ready Is Nothing OrElse ready(DirectCast(f, T))) Then
+                                           timer.Stop()
+                                           act(DirectCast(f, T))
+                                           Return
+                                       End If
+                                   Next
+                               End Sub
+        timer.Start()
+    End Sub
+
+    ''' <summary>Pumps the message queue until done is true (at most ten seconds).</summary>
+    Sub PumpUntil(ByVal done As Func(Of Boolean))
+        Dim limit As Date = Date.Now.AddSeconds(10)
+        While Not done() AndAlso Date.Now < limit
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        End While
+    End Sub
+
+End Module
