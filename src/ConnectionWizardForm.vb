@@ -181,7 +181,7 @@ Public Class ConnectionWizardForm
 
     Private Sub PasswordReminderLinkLabel_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles PasswordReminderLinkLabel.LinkClicked
         Dim URL As String
-        URL = "http://www.quaritro.com/Site/EP.aspx?id=PasswordReminder"
+        URL = MainForm.PasswordReminderUrl
 
         ' Process.Start with a URL opens it in the default browser.
         System.Diagnostics.Process.Start(URL)

@@ -1,6 +1,6 @@
 Public Class NewServiceForm
 
     Private Sub NewServiceForm_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Shown
-        WebBrowser.Navigate("http://www.quaritro.example/Site/QuariTro/NewAppWiz/IP.aspx?id=NewAppWiz_Intro&embedded=1")
+        WebBrowser.Navigate(MainForm.QuariTroBase + "QuariTro/NewAppWiz/IP.aspx?id=NewAppWiz_Intro&embedded=1")
     End Sub
 End Class
