@@ -21,6 +21,11 @@ Friend Module UI
         timer.Start()
     End Sub
 
+    ''' <summary>The text of a message box: Mono's MessageBox form keeps it in a private field.</summary>
+    Function MessageText(ByVal box As Form) As String
+        Return CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box))
+    End Function
+
     ''' <summary>Pumps the message queue until done is true (at most ten seconds).</summary>
     Sub PumpUntil(ByVal done As Func(Of Boolean))
         Dim limit As Date = Date.Now.AddSeconds(10)
