@@ -175,8 +175,8 @@ Public Class ConnectionWizardForm
     Private Sub ExitButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitButton.Click
         Me.Close()
 
-        ' Close the mainform
-        My.Forms.MainForm.Close()
+        ' Close the main form and end the program
+        Application.Exit()
     End Sub
 
     Private Sub PasswordReminderLinkLabel_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles PasswordReminderLinkLabel.LinkClicked

@@ -6,8 +6,11 @@ Imports System.Windows.Forms
 ''' </summary>
 Friend Module UI
 
-    ''' <summary>Runs act once on the first visible form of type T that opens and is ready.</summary>
-    Sub WhenShown(Of T As Form)(ByVal act As Action(Of T), Optional ByVal ready As Func(Of T, Boolean) = Nothing)
+    ''' <summary>
+    ''' Runs act once on the first visible form of type T that opens and is ready; disposing the
+    ''' timer that it returns gives up waiting.
+    ''' </summary>
+    Function WhenShown(Of T As Form)(ByVal act As Action(Of T), Optional ByVal ready As Func(Of T, Boolean) = Nothing) As Timer
         Dim timer As New Timer With {.Interval = 50}
         AddHandler timer.Tick, Sub()
                                    For Each f As Form In Application.OpenForms
@@ -19,20 +22,12 @@ Friend Module UI
                                    Next
                                End Sub
         timer.Start()
-    End Sub
+        Return timer
+    End Function
 
     ''' <summary>The text of a message box: Mono's MessageBox form keeps it in a private field.</summary>
     Function MessageText(ByVal box As Form) As String
         Return CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box))
     End Function
-
-    ''' <summary>Pumps the message queue until done is true (at most ten seconds).</summary>
-    Sub PumpUntil(ByVal done As Func(Of Boolean))
-        Dim limit As Date = Date.Now.AddSeconds(10)
-        While Not done() AndAlso Date.Now < limit
-            Application.DoEvents()
-            Threading.Thread.Sleep(10)
-        End While
-    End Sub
 
 End Module

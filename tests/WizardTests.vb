@@ -21,6 +21,27 @@ Public Class WizardTests
     End Sub
 
     <Fact>
+    Public Sub PrevGoesBackToTheStartPageAndExitClosesTheWizardAndTheMainWindow()
+        Dim startPage As String = Nothing
+        Dim wizard As ConnectionWizardForm = Nothing
+        UI.WhenShown(Of ConnectionWizardForm)(Sub(w)
+                                                  wizard = w
+                                                  w.ReuseAccountRadioButton.Checked = True
+                                                  w.NextButton.PerformClick()
+                                                  w.PrevButton.PerformClick()
+                                                  startPage = String.Join("|", w.Panel1.Visible, w.Panel2.Visible, w.NextButton.Text, w.ExitButton.Visible, w.PrevButton.Enabled)
+                                                  w.ExitButton.PerformClick()
+                                              End Sub)
+        My.Settings.Username = ""
+        Dim main As MainForm = My.Forms.MainForm
+        main.Show()
+
+        Assert.Equal("True|False|Next|True|False", startPage)
+        Assert.False(wizard.Visible)
+        Assert.False(main.Visible)
+    End Sub
+
+    <Fact>
     Public Sub CreateAccountTakesTheEmailAndThePasswordTheServiceReturned()
         Dim email As String = Guid.NewGuid().ToString("N") & "@example.org"
         Using wizard = OpenWizard()
