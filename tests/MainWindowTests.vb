@@ -81,6 +81,22 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
+    Public Sub FileNewJavaServiceOpensTheNewServiceDialog()
+        Dim dialog As NewServiceForm = Nothing
+        Dim title As String = Nothing
+        Using main = OpenMainWindow("kim@example.org", "secret")
+            UI.WhenShown(Of NewServiceForm)(Sub(f)
+                                                dialog = f
+                                                title = f.Text
+                                                f.Close()
+                                            End Sub)
+            main.QuariTroServiceToolStripMenuItem.PerformClick()
+        End Using
+        Assert.Equal("Create Java Service", title)
+        Assert.False(dialog.Visible)
+    End Sub
+
+    <Fact>
     Public Sub SidePanelScrollsOnlyWhenItsButtonsDoNotFit()
         Using main = OpenMainWindow("kim@example.org", "secret")
             Dim sideButtons = {main.QuariTroStoreButton, main.MobileUsersButton, main.UploadsButton, main.BannersButton, main.PagesButton,
