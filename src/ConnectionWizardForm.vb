@@ -84,7 +84,13 @@ Public Class ConnectionWizardForm
             ' Both start empty, so Password and the message box get an empty string rather than
             ' Nothing if the service leaves them unset.
             Dim errorString As String = ""
-            Dim success As Boolean = hostService.CreateAccount(email, password1, errorString)
+            Dim success As Boolean
+            Try
+                success = hostService.CreateAccount(email, password1, errorString)
+            Catch ex As Exception
+                ' A network or server failure is reported like a refusal, with its own message.
+                errorString = ex.Message
+            End Try
 
             ' Restores the cursor saved above before any message box is shown.
             Me.Cursor = frmCursor

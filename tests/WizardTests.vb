@@ -12,8 +12,8 @@ Public Class WizardTests
     End Function
 
     ''' <summary>Goes to the create page, types the email and presses Finish.</summary>
-    Private Shared Sub CreateAccount(ByVal wizard As ConnectionWizardForm, ByVal email As String)
-        My.Settings("QuariTro_com_quaritro_www_HostService") = StandIn
+    Private Shared Sub CreateAccount(ByVal wizard As ConnectionWizardForm, ByVal email As String, Optional ByVal service As String = StandIn)
+        My.Settings("QuariTro_com_quaritro_www_HostService") = service
         wizard.NewAccountRadioButton.Checked = True
         wizard.NextButton.PerformClick()
         wizard.CreateAccountTextBox.Text = email
@@ -54,7 +54,7 @@ Public Class WizardTests
     End Sub
 
     <Fact>
-    Public Sub RefusedAccountShowsTheServicesMessageAndKeepsTheWizardOpen()
+    Public Sub RefusedOrFailedAccountShowsTheMessageAndKeepsTheWizardOpen()
         Dim email As String = Guid.NewGuid().ToString("N") & "@example.org"
         Using first = OpenWizard()
             CreateAccount(first, email)
@@ -71,6 +71,22 @@ Public Class WizardTests
             Assert.Null(wizard.UserName)
             Assert.Null(wizard.Password)
             Assert.True(wizard.Panel3.Visible)
+        End Using
+
+        ' No service listens on port 1: the failure is shown the same way and the wait ends.
+        message = Nothing
+        UI.WhenShown(Of Windows.Forms.Form)(Sub(box)
+                                                message = UI.MessageText(box)
+                                                box.Close()
+                                            End Sub, Function(f) f.Text = "Error when creating account")
+        Using wizard = OpenWizard()
+            CreateAccount(wizard, email, "http://127.0.0.1:1/IWS/HostService.asmx")
+
+            Assert.False(String.IsNullOrEmpty(message))
+            Assert.Null(wizard.UserName)
+            Assert.True(wizard.Panel3.Visible)
+            Assert.False(wizard.NewAccountTimer.Enabled)
+            Assert.Equal(Windows.Forms.Cursors.Default, wizard.Cursor)
         End Using
     End Sub
 
