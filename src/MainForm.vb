@@ -62,8 +62,8 @@ Public Class MainForm
     Private Sub MainForm_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         'Store the username
         My.Settings.Username = Me.Username
-        'Store the password
-        My.Settings.Password = Me.Password
+        'Store the password, protected for the current user so the settings file does not hold it in plain text
+        My.Settings.Password = ProtectPassword(Me.Password)
 
     End Sub
 
@@ -78,7 +78,7 @@ Public Class MainForm
     Private Sub MainForm_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Shown
         'Load saved credentials, if not present start configuration wizard.
         Me.Username = My.Settings.Username
-        Me.Password = My.Settings.Password
+        Me.Password = UnprotectPassword(My.Settings.Password)
         If Me.Username.Length = 0 Or Me.Password.Length = 0 Then
             Dim f As New ConnectionWizardForm
             f.ShowDialog()
@@ -91,6 +91,19 @@ Public Class MainForm
 
         Login()
     End Sub
+
+    Private Shared Function ProtectPassword(ByVal password As String) As String
+        Return Convert.ToBase64String(ProtectedData.Protect(System.Text.Encoding.UTF8.GetBytes(If(password, "")), Nothing, DataProtectionScope.CurrentUser))
+    End Function
+
+    Private Shared Function UnprotectPassword(ByVal stored As String) As String
+        Try
+            Return System.Text.Encoding.UTF8.GetString(ProtectedData.Unprotect(Convert.FromBase64String(stored), Nothing, DataProtectionScope.CurrentUser))
+        Catch ex As Exception
+            'a password stored in plain text, before it was protected, is read as it is
+            Return stored
+        End Try
+    End Function
 
     Private Sub ManualLogin()
         Dim Form As New LoginForm

@@ -11,6 +11,20 @@ Public Class MainWindowTests
         Return main
     End Function
 
+    ''' <summary>What the sign-in dialog of a main window opened from the stored settings shows.</summary>
+    Private Shared Function StoredCredentials() As String
+        Dim prefilled As String = Nothing
+        Using main As New MainForm
+            main.Show()
+            UI.WhenShown(Of LoginForm)(Sub(login)
+                                           prefilled = login.UsernameTextBox.Text & "|" & login.PasswordTextBox.Text
+                                           login.Cancel.PerformClick()
+                                       End Sub)
+            main.AccountToolStripButton.PerformClick()
+        End Using
+        Return prefilled
+    End Function
+
     <Fact>
     Public Sub ExistingAccountSignsInWithTheTrimmedCredentials()
         UI.WhenShown(Of ConnectionWizardForm)(Sub(wizard)
@@ -24,8 +38,8 @@ Public Class MainWindowTests
             Assert.Equal("jo@example.org", main.AccountToolStripButton.Text)
             main.Close()
         End Using
-        Assert.Equal("jo@example.org", My.Settings.Username)
-        Assert.Equal("secret", My.Settings.Password)
+        Assert.NotEqual("secret", My.Settings.Password)
+        Assert.Equal("jo@example.org|secret", StoredCredentials())
     End Sub
 
     <Fact>
@@ -51,8 +65,9 @@ Public Class MainWindowTests
 
             Assert.False(main.Visible)
         End Using
-        Assert.Equal("kim@example.org", My.Settings.Username)
-        Assert.Equal("secret", My.Settings.Password)
+        ' The settings file does not hold the password in plain text, and the next start reads it back.
+        Assert.NotEqual("secret", My.Settings.Password)
+        Assert.Equal("kim@example.org|secret", StoredCredentials())
     End Sub
 
     <Fact>
