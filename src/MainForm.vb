@@ -119,12 +119,14 @@ Public Class MainForm
 
             Login()
         End If
+        Form.Dispose()
     End Sub
 
     Private Sub Login()
         'navigate to the login page
         Try
-            WebBrowser.Navigate(QuariTroBase + "EP.aspx?id=SignIn&u=" + Username + "&p=" + Password + "&embedded=1")
+            'the credentials are encoded so that characters such as & or + reach the portal as typed
+            WebBrowser.Navigate(QuariTroBase + "EP.aspx?id=SignIn&u=" + Net.WebUtility.UrlEncode(Username) + "&p=" + Net.WebUtility.UrlEncode(Password) + "&embedded=1")
             AccountToolStripButton.Text = Username 'update the title
         Catch ex As Exception
 
