@@ -109,6 +109,9 @@ Public Class MainWindowTests
         End Using
         Assert.Equal("Create Java Service", title)
         Assert.False(dialog.Visible)
+        ' A closed dialog left undisposed stays among the open forms, and Mono's WebBrowser in it fails
+        ' when a later test's modal dialog disables it.
+        dialog.Dispose()
     End Sub
 
     <Fact>

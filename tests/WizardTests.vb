@@ -54,7 +54,7 @@ Public Class WizardTests
     End Sub
 
     <Fact>
-    Public Sub RefusedOrFailedAccountShowsTheMessageAndKeepsTheWizardOpen()
+    Public Sub RefusedAccountShowsTheServicesMessageAndKeepsTheWizardOpen()
         Dim email As String = Guid.NewGuid().ToString("N") & "@example.org"
         Using first = OpenWizard()
             CreateAccount(first, email)
