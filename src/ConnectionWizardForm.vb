@@ -80,13 +80,13 @@ Public Class ConnectionWizardForm
             Dim hostService As New QuariTro.com.quaritro.www.HostService
 
             ' Call the webservice
-            Dim password1 As String = ""
+            Dim newPassword As String = ""
             ' Both start empty, so Password and the message box get an empty string rather than
             ' Nothing if the service leaves them unset.
             Dim errorString As String = ""
             Dim success As Boolean
             Try
-                success = hostService.CreateAccount(email, password1, errorString)
+                success = hostService.CreateAccount(email, newPassword, errorString)
             Catch ex As Exception
                 ' A network or server failure is reported like a refusal, with its own message.
                 errorString = ex.Message
@@ -112,7 +112,7 @@ Public Class ConnectionWizardForm
                 UserName = email
                 ' The create page never asks for a password, so the one from the service is
                 ' stored.
-                Password = password1
+                Password = newPassword
 
                 ' Close the dialog
                 Me.Close()

@@ -69,10 +69,10 @@ Public Class MainForm
 
     Private Sub MainForm_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Resize
         'Enable the up aand down navigation images when needed
-        Dim n As Boolean
-        n = QuariTroStoreButton.Location.Y < 0 Or GraphsButton.Location.Y + GraphsButton.Height > SplitContainer1.Panel1.Height
-        UpButton.Visible = n
-        DownButton.Visible = n
+        Dim buttonsOutOfView As Boolean
+        buttonsOutOfView = QuariTroStoreButton.Location.Y < 0 Or GraphsButton.Location.Y + GraphsButton.Height > SplitContainer1.Panel1.Height
+        UpButton.Visible = buttonsOutOfView
+        DownButton.Visible = buttonsOutOfView
     End Sub
 
     Private Sub MainForm_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Shown
