@@ -186,11 +186,8 @@ Public Class ConnectionWizardForm
     End Sub
 
     Private Sub PasswordReminderLinkLabel_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles PasswordReminderLinkLabel.LinkClicked
-        Dim URL As String
-        URL = MainForm.PasswordReminderUrl
-
         ' Process.Start with a URL opens it in the default browser.
-        System.Diagnostics.Process.Start(URL)
+        System.Diagnostics.Process.Start(MainForm.PasswordReminderUrl)
 
     End Sub
 

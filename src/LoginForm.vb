@@ -19,9 +19,7 @@ Public Class LoginForm
 
     Private Sub PasswordReminderLinkLabel_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles PasswordReminderLinkLabel.LinkClicked
         ' Open the password reminder page in the default browser
-        Dim reminderUrl As String = MainForm.PasswordReminderUrl
-        ' The shell opens the URL in the default browser.
-        System.Diagnostics.Process.Start(reminderUrl)
+        System.Diagnostics.Process.Start(MainForm.PasswordReminderUrl)
 
     End Sub
 End Class

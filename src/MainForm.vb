@@ -329,8 +329,7 @@ Public Class MainForm
     End Sub
 
     Private Sub HowToGoMobileToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles HowToGoMobileToolStripMenuItem.Click
-        Dim Url As String = "http://www.mobilemarketing.example/downloads/HowtoGoMobile.pdf"
-        System.Diagnostics.Process.Start(Url)
+        System.Diagnostics.Process.Start(UrlBase + "downloads/HowtoGoMobile.pdf")
     End Sub
 
 
